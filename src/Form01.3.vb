@@ -9,6 +9,62 @@ Partial Friend Class Form01
 #End Region
 
     ''' <summary>
+    ''' Reads the chosen recorder file: its header (the README's table) into Frame19 and Frame18, its
+    ''' samples into Fdt through DTLood. A file that is not a recorder file is left unread.
+    ''' </summary>
+    Public Sub InFileName_Change() Handles InFileName.TextChanged
+        Dim Fid As Short
+        Dim FiH As String
+        Dim FiA As String
+        Dim FiT As String
+        If InFileName.Text = "" Then Exit Sub
+        FileOpen(1, File1.Path & "\" & InFileName.Text, OpenMode.Binary, OpenAccess.Default, OpenShare.Default, -1)
+        FiH = New String(CChar(" "), 2)
+        FileGet(1, FiH, 1) '識別符号
+        FiA = New String(CChar(" "), 6)
+        FileGet(1, FiA, 25) '機種名
+        If Not ((Strings.Left(FiA, 4) = "8807" Or Strings.Left(FiA, 4) = "8835" Or Strings.Left(FiA, 4) = "8841" Or Strings.Left(FiA, 4) = "MR88") And FiH = "HW") Then
+            FileClose(1)
+            Exit Sub
+        End If
+        Label28(0).Text = Trim(FiA)
+        Tip = Val(Strings.Right(Trim(FiA), 2))
+        FiA = New String(CChar(" "), 8)
+        FileGet(1, FiA, 85) '設定日日付
+        FiT = New String(CChar(" "), 8)
+        FileGet(1, FiT, 97) '設定日時刻
+        ' Datset shifts both by Text4's hours and leaves hh:mm in FiT.
+        Label15(0).Text = Datset(Val(Text4.Text) * 60, FiA, FiT)
+        Label15(1).Text = FiT
+        ChN = HedVal(113)
+        Label21.Text = HedVal(121) 'サンプル数/ms (kHz)
+        LabASn.Text = HedVal(129)
+        Label26(0).Text = HedVal(137)
+        T_Div.Text = HedVal(145)
+        V_Div.Text = HedVal(153)
+        Label15(2).Text = T_Div.Text / Label21.Text & "ms"
+        Label15(3).Text = LabASn.Text / T_Div.Text
+        Label26(1).Text = LabASn.Text / Label21.Text
+        ' A channel is present when its range per DIV is set.
+        For Fid = 0 To 15
+            Vl(Fid) = HedVal(161 + Fid * 8)
+            Label14(Fid).Enabled = Vl(Fid) > 0
+            Label14(Fid).Text = IIf(Vl(Fid) > 0, Vl(Fid) & "V", "")
+        Next Fid
+        ' The header is one block: 512 bytes in a .MEM file, 1024 in a .wav file.
+        DTLood(1)
+        FileClose(1)
+        LoodFG = 0
+    End Sub
+
+    ''' <summary>The number written in ASCII in the 8 header bytes from Pos of file 1.</summary>
+    Private Function HedVal(ByVal Pos As Integer) As Single
+        Dim Fld As String = New String(CChar(" "), 8)
+        FileGet(1, Fld, Pos)
+        HedVal = Val(Fld)
+    End Function
+
+    ''' <summary>
     ''' Fills Fdt with one column per channel and the sample count LabASn from the header whose size
     ''' is given by HdCn. File 1 must already be open in Binary mode.
     ''' </summary>
@@ -479,6 +535,10 @@ Partial Friend Class Form01
 
         Next j
         ICm = 60
+        MaxCh = 16
+        For i = 1 To 12
+            mm(i) = Choose(i, 31, 28, 31, 30, 31, 30, 31, 31, 30, 31, 30, 31)
+        Next i
         ic = 0
         cr = ControlChars.NewLine
 

@@ -328,6 +328,8 @@ Partial Friend Class Form01
     Private Sub Command4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command4.Click
         Cursor = System.Windows.Forms.Cursors.WaitCursor
         Form02.ShowDialog()
+        ' Mono raises no Activated for this form when the dialog closes.
+        Form01_Activated(Me, New System.EventArgs())
     End Sub
 
     Private Sub Command5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command5.Click

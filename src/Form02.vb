@@ -17,7 +17,8 @@ Friend Class Form02
             fom03go = -1
             Form01.InFileName.Text = FileName(0)
         End If
-        Me.Visible = False
+        ' Under Mono, hiding a modal form does not end ShowDialog; closing it does.
+        Me.Close()
         Me.Cursor = System.Windows.Forms.Cursors.Default
         Form01.Cursor = System.Windows.Forms.Cursors.Default
 

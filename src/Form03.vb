@@ -47,8 +47,12 @@ Friend Class Form03
         FileOpen(FileNumber, Name, OpenMode.Binary)
     End Sub
 
+    ''' <summary>
+    ''' Starts the conversion once the events in hand are done, so that Form01_Activated has hidden
+    ''' Form01 first.
+    ''' </summary>
     Private Sub Form03_Shown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Shown
-        Main_Loop3M()
+        BeginInvoke(New MethodInvoker(AddressOf Main_Loop3M))
     End Sub
 
     ''' <summary>

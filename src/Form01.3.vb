@@ -415,7 +415,7 @@ Partial Friend Class Form01
         ' of the last listed file, or -1 when none matched.
         FileN_Max = FileN_Max - 1
 
-        If FileN_Max > 0 Then
+        If FileN_Max >= 0 Then
 
             Label41.Text = "日時データソート中"
             Label41.Refresh()

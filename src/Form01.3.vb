@@ -217,7 +217,7 @@ Partial Friend Class Form01
         If Check4.CheckState = 1 Then
             File1.Pattern = "*.wav"
         Else
-            File1.Pattern = "*.mem"
+            File1.Pattern = "*.MEM"
         End If
         ' Relists and resorts the folder with the new file pattern.
         Dir1_Change(Dir1, New System.EventArgs())

@@ -58,6 +58,9 @@ Public Class SettingsTests
         F1._Option6_2.Checked = True
         Assert.Equal({2S, 1S, 4S, 3S}, CH.Take(4).ToArray())
         Assert.True(F1._Option5_3.Checked)
+        F1._Option3_0.Checked = True
+        F1._Option5_2.Checked = True
+        Assert.Equal({1S, 2S, 3S, 4S}, CH.Take(4).ToArray())
     End Sub
 
     <Fact>
@@ -85,6 +88,10 @@ Public Class SettingsTests
         Raise(F1._Text1_1, "OnLeave")
         Assert.Equal("0.01", F1._Text1_0.Text)
         Assert.Equal(0.01!, Ir(0))
+        ' Back to the defaults for the other tests.
+        F1._Text10_0.Text = "1" : Raise(F1._Text10_0, "OnLeave")
+        F1._Text11_0.Text = "2" : Raise(F1._Text11_0, "OnLeave")
+        F1._Text1_0.Text = "0.1" : Raise(F1._Text1_0, "OnLeave")
     End Sub
 
     <Fact>

@@ -8,6 +8,9 @@ Public Class SettingsTests
         Assert.True(F1.Visible)
         Assert.Equal({"WAVE0001.MEM", "WAVE0002.MEM", "WAVE0003.MEM"}, F1.File1.Items.Cast(Of String).ToArray())
         Assert.Equal("3", F1.Label36(2).Text)
+        ' Feeders 1 to 7, from MaxCh = 16 channels.
+        Assert.Equal(8, F1.Combo1.Items.Count)
+        Assert.Equal(7.0, Val(F1.Combo1.Items(7)))
     End Sub
 
     <Fact>

@@ -33,6 +33,9 @@ Partial Friend Class Form01
         FileGet(1, FiA, 85) '設定日日付
         FiT = New String(CChar(" "), 8)
         FileGet(1, FiT, 97) '設定日時刻
+        For Fid = 1 To 12
+            mm(Fid) = Date.DaysInMonth(DateValue(FiA).Year, Fid)
+        Next Fid
         ' Datset shifts both by Text4's hours and leaves hh:mm in FiT.
         Label15(0).Text = Datset(Val(Text4.Text) * 60, FiA, FiT)
         Label15(1).Text = FiT
@@ -538,9 +541,6 @@ Partial Friend Class Form01
         Next j
         ICm = 60
         MaxCh = 16
-        For i = 1 To 12
-            mm(i) = Choose(i, 31, 28, 31, 30, 31, 30, 31, 31, 30, 31, 30, 31)
-        Next i
         ic = 0
         cr = ControlChars.NewLine
 

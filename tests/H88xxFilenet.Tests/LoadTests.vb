@@ -71,10 +71,14 @@ Public Class LoadTests
             F1.Text4.Text = "9"
             Assert.Equal("24-02-01", F1.Label15(0).Text)
             Assert.Equal("08:30", F1.Label15(1).Text)
+            ' 2024 is a leap year: the day after 28 February is 29 February.
+            Open(Record("1 60 24-02-28 23:30:00 8835 " & TwoWattmeter))
+            Assert.Equal("24-02-29", F1.Label15(0).Text)
+            Assert.Equal("08:30", F1.Label15(1).Text)
         Finally
             F1.Text4.Text = "0"
         End Try
-        Assert.Equal("24-01-31", F1.Label15(0).Text)
+        Assert.Equal("24-02-28", F1.Label15(0).Text)
     End Sub
 
     <Fact>

@@ -186,14 +186,14 @@ Partial Friend Class Form01
 
         '極性反転
         If Check6(0).CheckState = 1 Then
-            For Fid = 0 To Val(LabASn.Text)
-                Fdt(Fid, 0) = Fdt(Fid, 0) * -1
-            Next Fid
+            For ip = 0 To Val(LabASn.Text)
+                Fdt(ip, 0) = Fdt(ip, 0) * -1
+            Next ip
         End If
         If Check6(1).CheckState = 1 Then
-            For Fid = 0 To Val(LabASn.Text)
-                Fdt(Fid, 1) = Fdt(Fid, 1) * -1
-            Next Fid
+            For ip = 0 To Val(LabASn.Text)
+                Fdt(ip, 1) = Fdt(ip, 1) * -1
+            Next ip
         End If
 
         Cursor = System.Windows.Forms.Cursors.Default
@@ -315,15 +315,17 @@ Partial Friend Class Form01
         End If
         FidMax = Val(Combo1.Text) - 1
 
-        ' Reruns the Option8 handler so the channel display follows the new circuit count.
-        Option8_CheckedChanged(Option8(0), New System.EventArgs())
+        ' Reruns the Option8 handler for the checked type, Q(15), so the extension follows the new
+        ' circuit count.
+        Option8_CheckedChanged(Option8(Q(15)), New System.EventArgs())
 
         If Label7.Text <> "" Then
-            ' Cuts the name at the first "." before adding kaku, so "abc.x" becomes "abc" & kaku.
-            If InStr(Label7.Text, ".") = 0 Then
+            ' Cuts the file's name at its first "." before adding kaku, so "abc.x" becomes "abc" &
+            ' kaku.
+            If InStr(Len(Label7.Text) - Len(IO.Path.GetFileName(Label7.Text)) + 1, Label7.Text, ".") = 0 Then
                 Label7.Text = Label7.Text & kaku
             Else
-                Label7.Text = Mid(Label7.Text, 1, InStr(Label7.Text, ".") - 1) & kaku
+                Label7.Text = Mid(Label7.Text, 1, InStr(Len(Label7.Text) - Len(IO.Path.GetFileName(Label7.Text)) + 1, Label7.Text, ".") - 1) & kaku
             End If
         End If
     End Sub
@@ -544,9 +546,9 @@ Partial Friend Class Form01
         ic = 0
         cr = ControlChars.NewLine
 
-        ' Adds circuit counts up to (MaxCh - 2) \ 2, capped at 9; MaxCh = 16 gives 1 to 7. Str
-        ' adds a leading space, which Val ignores.
-        For i = 1 To If((MaxCh - 2) \ 2 > 9, 9, (MaxCh - 2) \ 2)
+        ' Adds circuit counts 2 up to (MaxCh - 2) \ 2, capped at 9, after the 1 above; MaxCh = 16
+        ' gives 1 to 7. Str adds a leading space, which Val ignores.
+        For i = 2 To If((MaxCh - 2) \ 2 > 9, 9, (MaxCh - 2) \ 2)
             Combo1.Items.Add(Str(i))
         Next i
 

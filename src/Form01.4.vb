@@ -231,12 +231,12 @@ Partial Friend Class Form01
         End If
         Value = Label7.Text <> ""
         If Value Then
-            ' Everything from the first "." onward is replaced by kaku. For example, "data.hm3"
-            ' becomes "data.hv3"; a name without "." just gets kaku appended.
-            If InStr(Label7.Text, ".") = 0 Then
+            ' Everything from the first "." in the file's name onward is replaced by kaku. For
+            ' example, "data.hm3" becomes "data.hv3"; a name without "." just gets kaku appended.
+            If InStr(Len(Label7.Text) - Len(IO.Path.GetFileName(Label7.Text)) + 1, Label7.Text, ".") = 0 Then
                 Label7.Text = Label7.Text & kaku
             Else
-                Label7.Text = Mid(Label7.Text, 1, InStr(Label7.Text, ".") - 1) & kaku
+                Label7.Text = Mid(Label7.Text, 1, InStr(Len(Label7.Text) - Len(IO.Path.GetFileName(Label7.Text)) + 1, Label7.Text, ".") - 1) & kaku
             End If
             ' Label7_Change has no Handles clause, so it runs only when called, as here.
             Label7_Change()
@@ -400,12 +400,12 @@ Partial Friend Class Form01
         sfNewFile.RestoreDirectory = True  'ダイアログボックスを閉じる前に現在のディレクトリを復元する場合は、
         sfNewFile.OverwritePrompt = True   '同名ファイルが存在する場合に警告を表示する場合は、
         If (sfNewFile.ShowDialog() = System.Windows.Forms.DialogResult.OK) Then
-            ' As in Option8, the name is cut at the first "." in the full path before kaku is
-            ' added.
-            If (InStr(sfNewFile.FileName, ".")) = 0 Then
+            ' As in Option8, the file's name is cut at its first "." before kaku is added; a "." in
+            ' a folder's name stays.
+            If (InStr(Len(sfNewFile.FileName) - Len(IO.Path.GetFileName(sfNewFile.FileName)) + 1, sfNewFile.FileName, ".")) = 0 Then
                 Label7.Text = sfNewFile.FileName & kaku
             Else
-                Label7.Text = Mid(sfNewFile.FileName, 1, InStr(sfNewFile.FileName, ".") - 1) & kaku
+                Label7.Text = Mid(sfNewFile.FileName, 1, InStr(Len(sfNewFile.FileName) - Len(IO.Path.GetFileName(sfNewFile.FileName)) + 1, sfNewFile.FileName, ".") - 1) & kaku
             End If
             Label7_Change()
         End If

@@ -100,6 +100,11 @@ Public Class LoadTests
             F1.Check2.CheckState = CheckState.Checked
             F1.InFileName_Change()
             Assert.Equal({Plain(40, 1), Plain(40, 0)}, {Fdt(40, 0), Fdt(40, 1)})
+            F1.Check2.CheckState = CheckState.Unchecked
+            ' Past 32767 samples the inversion still reaches the last one.
+            F1._Check6_0.CheckState = CheckState.Checked
+            Open(Record("1 60 24-01-15 10:00:00 8835 " & TwoWattmeter.Replace("10 1000", "10 40000")))
+            Assert.Equal({475S, -475S}, {Fdt(39950, 0), Fdt(39850, 0)})
         Finally
             F1._Check1_0.CheckState = CheckState.Unchecked
             F1._Check6_0.CheckState = CheckState.Unchecked

@@ -8,9 +8,8 @@ Public Class SettingsTests
         Assert.True(F1.Visible)
         Assert.Equal({"WAVE0001.MEM", "WAVE0002.MEM", "WAVE0003.MEM"}, F1.File1.Items.Cast(Of String).ToArray())
         Assert.Equal("3", F1.Label36(2).Text)
-        ' Feeders 1 to 7, from MaxCh = 16 channels.
-        Assert.Equal(8, F1.Combo1.Items.Count)
-        Assert.Equal(7.0, Val(F1.Combo1.Items(7)))
+        ' Feeders 1 to 7, each once, from MaxCh = 16 channels.
+        Assert.Equal({1.0, 2.0, 3.0, 4.0, 5.0, 6.0, 7.0}, F1.Combo1.Items.Cast(Of String).Select(Function(c) Val(c)).ToArray())
     End Sub
 
     <Fact>
@@ -24,6 +23,15 @@ Public Class SettingsTests
         Assert.True(F1.Command4.Enabled)
         F1._Option8_4.Checked = True
         Assert.Equal("/tmp/result.hn1", F1.Label7.Text)
+        ' Only a "." in the file's own name starts its extension.
+        F1.Label7.Text = "/tmp/h88.out/result"
+        F1._Option8_3.Checked = True
+        Assert.Equal("/tmp/h88.out/result.hv1", F1.Label7.Text)
+        F1._Option8_4.Checked = True
+        ' The extension counts the feeders.
+        F1.Combo1.SelectedIndex = 1
+        Assert.Equal("/tmp/h88.out/result.hn2", F1.Label7.Text)
+        F1.Combo1.SelectedIndex = 0
         Assert.True(F1._Option1_2.Checked)
         Assert.False(F1._Option1_0.Enabled)
     End Sub

@@ -7,8 +7,9 @@ Friend Class Form02
     Inherits System.Windows.Forms.Form
 
     Private Sub cha2(ByVal Col As Short, ByVal X As Short, ByVal Y As Short, ByRef pr As String)
-        Dim myBrush As New SolidBrush(ColorTranslator.FromOle(QBColor(Col)))
-        AutoGraphics(Picture1).DrawString(pr, Me.Font, myBrush, CSng(X / 15), CSng(Y / 15))
+        Using myBrush As New SolidBrush(ColorTranslator.FromOle(QBColor(Col))), g As Graphics = AutoGraphics(Picture1)
+            g.DrawString(pr, Me.Font, myBrush, CSng(X / 15), CSng(Y / 15))
+        End Using
     End Sub
 
     Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
@@ -52,7 +53,7 @@ Friend Class Form02
         ElseIf Q(2) = 4 Then
             k0 = 1
         End If
-        Dim vr(15), st(15), vrms(15) As Single
+        Dim vr(19), st(19), vrms(19) As Single
         ' Clearing the text first makes the reassignment a real change, so TextChanged fires even
         ' when the name is the same.
         If LoodFG = 1 Then
@@ -237,7 +238,7 @@ Friend Class Form02
 
     End Sub
     Private Sub vectol2(ByRef abec() As Single, ByRef bbec() As Single, ByRef becr As Single, ByRef k0 As Single, ByRef x0 As Short, ByRef y0 As Short, ByRef Q() As Short, ByRef vbL As Short, ByRef Fed As Short)
-        Dim ben(15) As Single
+        Dim ben(19) As Single
         Dim cBt As Short
         Dim BIr, BIs, CIr, cis As Single
         Dim j As Short
@@ -367,9 +368,10 @@ Friend Class Form02
     ''' Coordinates are twips, at 15 per pixel; Dr_S is used as a DashStyle value.
     ''' </summary>
     Private Sub F2_Lin(ByVal x1 As Short, ByVal y1 As Short, ByVal x2 As Short, ByVal y2 As Short, ByVal Dr_S As Short, Optional ByVal col As Short = 0, Optional ByVal BF As String = "")
-        Dim myPen As New Pen((ColorTranslator.FromOle(QBColor(col))))
-        myPen.DashStyle = Dr_S
-        AutoGraphics(Picture1).DrawLine(myPen, CShort(x1 / 15), CShort(y1 / 15), CShort(x2 / 15), CShort(y2 / 15))
+        Using myPen As New Pen((ColorTranslator.FromOle(QBColor(col)))), g As Graphics = AutoGraphics(Picture1)
+            myPen.DashStyle = Dr_S
+            g.DrawLine(myPen, CShort(x1 / 15), CShort(y1 / 15), CShort(x2 / 15), CShort(y2 / 15))
+        End Using
     End Sub
 
     Private Function AutoGraphics(ByVal picSource As PictureBox) As System.Drawing.Graphics

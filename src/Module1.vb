@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
 Module Module1
-    Public CH(15) As Short
+    Public CH(19) As Short
     Public Const sc As Single = 57.29578
     Public Const Pi As Single = 3.1415925
 

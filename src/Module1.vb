@@ -81,10 +81,11 @@ bTypeAveContinue:
         vta(l) = vt(l)
         wtv(l) = wt0(l)
         vav(l) = va0(l)
+        wti(l) = 0
         For n = 0 To FidMax
             ita(n, l) = IT(n, l)
             wta(n, l) = WT(n, l)
-            wti(l) = wt1(n, l)
+            wti(l) += wt1(n, l)
             vrta(n, l) = vrt(n, l)
             vai(n, l) = va1(n, l)
         Next n
@@ -1112,6 +1113,7 @@ Public Sub Main_Loop()
             If l2 > 49 And Hvhm < vh(l2) Then Hvhm = vh(l2)
         Next l2
         For c_t = 0 To FidMax
+            VTL = 0 : itl = 0
             For l2 = 2 To hr
                 ' A channel with zero fundamental current skips all its orders and keeps iht = 0
                 ' and Ihm = 2.
@@ -1419,6 +1421,7 @@ Public Sub Main_Loop3M()
             If l2 > 49 And Hvhm < vh(l2) Then Hvhm = vh(l2)
         Next l2
         For c_t = 0 To FidMax
+            VTL = 0 : itl = 0
             For l2 = 2 To hr
                 If IT(c_t, 1) = 0 Then Exit For
                 Ih(c_t, l2) = IT(c_t, l2) / IT(c_t, 1) * 100

@@ -64,6 +64,15 @@ Public Class ConversionTests
     End Sub
 
     <Fact>
+    Public Sub EachFeedersHarmonicAngleIsItsOwn()
+        ' Feeder 2 is feeder 1 with its fifth-order currents a quarter turn on.
+        Dim Folder As String = Record("1 60 24-01-15 10:00:00 8835 " & TwoWattmeter & " 0.5,50,0.3,-30,5,10,90 0.5,50,0.3,90,5,10,330")
+        Dim Printed As String = Run(Reflection.Assembly.GetExecutingAssembly().Location, "convert " & Folder & " " & IO.Path.Combine(Folder, "result") & " 2 2")
+        Dim Angle As Short() = Printed.Split({"rht "}, StringSplitOptions.None)(1).Split(" "c).Select(Function(a) CShort(a)).ToArray()
+        Assert.InRange(Math.Abs(Math.Abs(Angle(1) - Angle(0)) - 180), 88, 92)
+    End Sub
+
+    <Fact>
     Public Sub ThreePhase3MWritesEachPhaseToItsOwnFile()
         Dim Output As String = Convert(Record("2 60 24-01-15 13:45:00 8835 " & TwoWattmeter), " 4")
         For Each Name As String In {Output & ".hn1", Output & "2.hn1", Output & "3.hn1"}

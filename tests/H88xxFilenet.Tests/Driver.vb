@@ -75,8 +75,9 @@ End Module
 
 ''' <summary>
 ''' Runs the program in a process of its own for the jobs that end with End: "exit FOLDER" clicks
-''' 終了; "convert FOLDER OUTPUT [TYPE]" sets the output name, and with TYPE the measurement type,
-''' then starts the conversion and answers the wiring check ＯＫ.
+''' 終了; "convert FOLDER OUTPUT [TYPE [FEEDERS]]" sets the output name, and with TYPE the measurement
+''' type and FEEDERS the feeder count, then starts the conversion, answers the wiring check ＯＫ and
+''' prints each feeder's harmonic power angle rht as Form03 closes.
 ''' </summary>
 Module Program
     <STAThread()>
@@ -86,6 +87,8 @@ Module Program
             F1.Command5.PerformClick()
         Else
             If Args.Length > 3 Then F1.Option2(CShort(Args(3))).Checked = True
+            If Args.Length > 4 Then F1.Combo1.SelectedIndex = CInt(Args(4)) - 1
+            AddHandler F3.FormClosing, Sub() Console.WriteLine("rht " & String.Join(" ", rht))
             F1.Label7.Text = Args(2)
             F1.Option8(3).Checked = True
             F1.Option8(4).Checked = True

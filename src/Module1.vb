@@ -945,7 +945,7 @@ Public Sub Main_Loop()
             For l2 = 0 To P
                 Dat(2, l2) = Dat(0, l2) - Dat(1, l2)
                 For c_t = 0 To FidMax
-                    If Form01.Check1(c_t * 1 + 1).CheckState = CheckState.Checked Then
+                    If Form01.Check1(c_t * 2 + 1).CheckState = CheckState.Checked Then
                         Dat(5 + c_t * 3, l2) = Dat(3 + c_t * 3, l2) - Dat(4 + c_t * 3, l2)
                     Else
                         Dat(5 + c_t * 3, l2) = Dat(3 + c_t * 3, l2) + Dat(4 + c_t * 3, l2)
@@ -1251,7 +1251,7 @@ Public Sub Main_Loop3M()
             For l2 = 0 To P
                 Dat(2, l2) = Dat(0, l2) - Dat(1, l2)
                 For c_t = 0 To FidMax
-                    If Form01.Check1(c_t * 1 + 1).CheckState = CheckState.Checked Then
+                    If Form01.Check1(c_t * 2 + 1).CheckState = CheckState.Checked Then
                         Dat(5 + c_t * 3, l2) = Dat(3 + c_t * 3, l2) - Dat(4 + c_t * 3, l2)
                     Else
                         Dat(5 + c_t * 3, l2) = Dat(3 + c_t * 3, l2) + Dat(4 + c_t * 3, l2)
@@ -1269,7 +1269,7 @@ Public Sub Main_Loop3M()
                 Dat(1, l2) = Dat(1, l2) + Dat(2, l2)
 
                 For c_t = 0 To FidMax
-                    If Form01.Check1(c_t * 1 + 1).CheckState = CheckState.Checked Then
+                    If Form01.Check1(c_t * 2 + 1).CheckState = CheckState.Checked Then
                         Dat(5 + c_t * 3, l2) = -(Dat(3 + c_t * 3, l2) + Dat(4 + c_t * 3, l2)) / 3
                         Dat(3 + c_t * 3, l2) = Dat(3 + c_t * 3, l2) + Dat(5 + c_t * 3, l2)
                         Dat(4 + c_t * 3, l2) = Dat(4 + c_t * 3, l2) + Dat(5 + c_t * 3, l2)

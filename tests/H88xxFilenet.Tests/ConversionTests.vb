@@ -64,12 +64,16 @@ Public Class ConversionTests
     End Sub
 
     <Fact>
-    Public Sub EachFeedersHarmonicAngleIsItsOwn()
-        ' Feeder 2 is feeder 1 with its fifth-order currents a quarter turn on.
-        Dim Folder As String = Record("1 60 24-01-15 10:00:00 8835 " & TwoWattmeter & " 0.5,50,0.3,-30,5,10,90 0.5,50,0.3,90,5,10,330")
-        Dim Printed As String = Run(Reflection.Assembly.GetExecutingAssembly().Location, "convert " & Folder & " " & IO.Path.Combine(Folder, "result") & " 2 2")
+    Public Sub EachFeederIsWorkedOutOnItsOwn()
+        ' Feeder 2, wired the other way round and set 反転, is feeder 1 with its fifth-order currents a
+        ' quarter turn on.
+        Dim Folder As String = Record("1 60 24-01-15 10:00:00 8835 " & TwoWattmeter & " 0.5,50,0.3,150,5,10,270 0.5,50,0.3,270,5,10,150")
+        Dim Printed As String = Run(Reflection.Assembly.GetExecutingAssembly().Location, "convert " & Folder & " " & IO.Path.Combine(Folder, "result") & " 2 2 2")
         Dim Angle As Short() = Printed.Split({"rht "}, StringSplitOptions.None)(1).Split(" "c).Select(Function(a) CShort(a)).ToArray()
         Assert.InRange(Math.Abs(Math.Abs(Angle(1) - Angle(0)) - 180), 88, 92)
+        ' Feeder 2's currents follow the voltages and feeder 1's currents and angles in the record.
+        Dim Bytes As Byte() = IO.File.ReadAllBytes(IO.Path.Combine(Folder, "result.hn2"))
+        Assert.InRange(BitConverter.ToSingle(Bytes, 6 + 1024 + 1536), 2.97!, 3.03!)
     End Sub
 
     <Fact>

@@ -75,9 +75,10 @@ End Module
 
 ''' <summary>
 ''' Runs the program in a process of its own for the jobs that end with End: "exit FOLDER" clicks
-''' 終了; "convert FOLDER OUTPUT [TYPE [FEEDERS]]" sets the output name, and with TYPE the measurement
-''' type and FEEDERS the feeder count, then starts the conversion, answers the wiring check ＯＫ and
-''' prints each feeder's harmonic power angle rht as Form03 closes.
+''' 終了; "convert FOLDER OUTPUT [TYPE [FEEDERS [BOX...]]]" sets the output name, and with TYPE the
+''' measurement type, FEEDERS the feeder count and each BOX a Check1 box to check, then starts the
+''' conversion, answers the wiring check ＯＫ and prints each feeder's harmonic power angle rht as
+''' Form03 closes.
 ''' </summary>
 Module Program
     <STAThread()>
@@ -88,6 +89,9 @@ Module Program
         Else
             If Args.Length > 3 Then F1.Option2(CShort(Args(3))).Checked = True
             If Args.Length > 4 Then F1.Combo1.SelectedIndex = CInt(Args(4)) - 1
+            For Each Box As String In Args.Skip(5)
+                F1.Check1(CShort(Box)).CheckState = CheckState.Checked
+            Next
             AddHandler F3.FormClosing, Sub() Console.WriteLine("rht " & String.Join(" ", rht))
             F1.Label7.Text = Args(2)
             F1.Option8(3).Checked = True

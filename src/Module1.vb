@@ -981,8 +981,8 @@ Public Sub Main_Loop()
                 Call FFT(br, P, l0, fti, r, e)
                 For l2 = 1 To hr
                     Ar = 1
-                    bI(c_t, ph, l2) = ((r(l2) + r(P - l2))) * Vl(CH((c_t + 1) * (k0 + 1)) - 1) / d1 / 1.41421 * CT(c_t) / Ir(c_t) * Ar
-                    aI(c_t, ph, l2) = ((fti(P - l2) - fti(l2))) * Vl(CH((c_t + 1) * (k0 + 1)) - 1) / d1 / 1.41421 * CT(c_t) / Ir(c_t) * Ar
+                    bI(c_t, ph, l2) = ((r(l2) + r(P - l2))) * Vl(CH((c_t + 1) * (k0 + 1) + IIf(FidMax = 0 And k0 = 0, 1, 0)) - 1) / d1 / 1.41421 * CT(c_t) / Ir(c_t) * Ar
+                    aI(c_t, ph, l2) = ((fti(P - l2) - fti(l2))) * Vl(CH((c_t + 1) * (k0 + 1) + IIf(FidMax = 0 And k0 = 0, 1, 0)) - 1) / d1 / 1.41421 * CT(c_t) / Ir(c_t) * Ar
                 Next l2
                 bI0(c_t, ph) = (r(1) + r(P - 1))
                 aI0(c_t, ph) = (fti(P - 1) - fti(1))
@@ -1002,7 +1002,7 @@ Public Sub Main_Loop()
                 For l2 = 0 To P - 1
                     Irms(c_t, CW) = Irms(c_t, CW) + Dat(c_t * 3 + CW + 3, l2) ^ 2
                 Next l2
-                Irms(c_t, CW) = Math.Sqrt(Irms(c_t, CW) / P) * Vl(CH((c_t + 1) * (k0 + 1)) - 1) / d1 * CT(c_t) / Ir(c_t)
+                Irms(c_t, CW) = Math.Sqrt(Irms(c_t, CW) / P) * Vl(CH((c_t + 1) * (k0 + 1) + IIf(FidMax = 0 And k0 = 0, 1, 0)) - 1) / d1 * CT(c_t) / Ir(c_t)
             Next c_t
         Next CW
         For l2 = 1 To hr
@@ -1307,8 +1307,8 @@ Public Sub Main_Loop3M()
                 Call FFT(br, P, l0, fti, r, e)
                 For l2 = 1 To hr
                     Ar = 1
-                    bI(c_t, ph, l2) = ((r(l2) + r(P - l2))) * Vl(CH((c_t + 1) * (k0 + 1)) - 1) / d1 / 1.41421 * CT(c_t) / Ir(c_t) * Ar
-                    aI(c_t, ph, l2) = ((fti(P - l2) - fti(l2))) * Vl(CH((c_t + 1) * (k0 + 1)) - 1) / d1 / 1.41421 * CT(c_t) / Ir(c_t) * Ar
+                    bI(c_t, ph, l2) = ((r(l2) + r(P - l2))) * Vl(CH((c_t + 1) * (k0 + 1) + IIf(FidMax = 0 And k0 = 0, 1, 0)) - 1) / d1 / 1.41421 * CT(c_t) / Ir(c_t) * Ar
+                    aI(c_t, ph, l2) = ((fti(P - l2) - fti(l2))) * Vl(CH((c_t + 1) * (k0 + 1) + IIf(FidMax = 0 And k0 = 0, 1, 0)) - 1) / d1 / 1.41421 * CT(c_t) / Ir(c_t) * Ar
                     bI(c_t, ph + 3, l2) = bI(c_t, ph + 3, l2) + 複素数.ImPROj(aI(c_t, ph, l2), bI(c_t, ph, l2), Math.Cos(l3 * l2), Math.Sin(l3 * l2))
                     aI(c_t, ph + 3, l2) = aI(c_t, ph + 3, l2) + 複素数.ImPRO(aI(c_t, ph, l2), bI(c_t, ph, l2), Math.Cos(l3 * l2), Math.Sin(l3 * l2))
                 Next l2
@@ -1331,7 +1331,7 @@ Public Sub Main_Loop3M()
                 For l2 = 0 To P - 1
                     Irms(c_t, CW) = Irms(c_t, CW) + Dat(c_t * 3 + CW + 3, l2) ^ 2
                 Next l2
-                Irms(c_t, CW) = Math.Sqrt(Irms(c_t, CW) / P) * Vl(CH((c_t + 1) * (k0 + 1)) - 1) / d1 * CT(c_t) / Ir(c_t)
+                Irms(c_t, CW) = Math.Sqrt(Irms(c_t, CW) / P) * Vl(CH((c_t + 1) * (k0 + 1) + IIf(FidMax = 0 And k0 = 0, 1, 0)) - 1) / d1 * CT(c_t) / Ir(c_t)
             Next c_t
         Next CW
         For l2 = 1 To hr

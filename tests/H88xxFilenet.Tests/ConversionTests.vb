@@ -46,6 +46,17 @@ Public Class ConversionTests
         F2._Command1_0.PerformClick()
         Assert.False(F2.Visible)
         Assert.Equal(0S, fom03go)
+        ' 単相２線 takes feeder 1's current from ch2, with ch2's range.
+        Open(Record("1 60 24-01-15 10:00:00 8835 10 1000 2 160 50,50,100,0,5,5,0 0.5,50,0.3,-30,5,10,0"))
+        Try
+            F1._Option2_0.Checked = True
+            F2.Show()
+            Assert.True(F2.Label2.Text.Contains("入力電流,I1r= 3.0A"), F2.Label2.Text)
+            F2._Command1_0.PerformClick()
+        Finally
+            F1._Option2_2.Checked = True
+            F1._Option5_2.Checked = True
+        End Try
     End Sub
 
     <Fact>
@@ -61,6 +72,8 @@ Public Class ConversionTests
         Assert.InRange(Values(2) / Values(0), 0, 0.002)
         Assert.InRange(Values(256), 2.97, 3.03)
         Assert.InRange(Values(260) / Values(256), 0.098, 0.102)
+        Output = Convert(Record("1 60 24-01-15 10:00:00 8835 10 1000 2 160 50,50,100,0,5,5,0 0.5,50,0.3,-30,5,10,0"), " 0")
+        Assert.InRange(Result(Output & ".hn1", 0, Stamp)(256), 2.97, 3.03)
     End Sub
 
     <Fact>

@@ -85,16 +85,17 @@ Friend Class Form03
     ''' drawing space.
     ''' </summary>
     Public Sub F3_Lin(ByVal x1 As Single, ByVal y1 As Single, ByVal x2 As Single, ByVal y2 As Single, ByVal Ds As Short, ByVal Col As Short, ByVal BF As String)
-        Dim myPen As New Pen(ColorTranslator.FromOle(QBColor(Col)))
-        myPen.DashStyle = Ds
         Dim Box As New RectangleF(Math.Min(x1, x1 + x2) * P1WS, Math.Min(y1, y1 + y2) * P1HS, Math.Abs(x2) * P1WS, Math.Abs(y2) * P1HS)
-        If BF = "" Then
-            AutoGraphics(Picture1).DrawLine(myPen, x1 * P1WS, y1 * P1HS, x2 * P1WS, y2 * P1HS)
-        ElseIf BF = "BF" Then
-            AutoGraphics(Picture1).FillRectangle(New SolidBrush(myPen.Color), Box)
-        Else
-            AutoGraphics(Picture1).DrawRectangle(myPen, Box.X, Box.Y, Box.Width, Box.Height)
-        End If
+        Using myPen As New Pen(ColorTranslator.FromOle(QBColor(Col))), myBrush As New SolidBrush(myPen.Color), g As Graphics = AutoGraphics(Picture1)
+            myPen.DashStyle = Ds
+            If BF = "" Then
+                g.DrawLine(myPen, x1 * P1WS, y1 * P1HS, x2 * P1WS, y2 * P1HS)
+            ElseIf BF = "BF" Then
+                g.FillRectangle(myBrush, Box)
+            Else
+                g.DrawRectangle(myPen, Box.X, Box.Y, Box.Width, Box.Height)
+            End If
+        End Using
     End Sub
 
     Public Function AutoGraphics(ByVal picSource As PictureBox) As System.Drawing.Graphics

@@ -102,10 +102,9 @@ bTypeAveContinue:
 End Sub
 Public Sub cha(ByVal Col As Short, ByRef X As Short, ByRef Y As Short, ByRef pr As String)
     '文字表示ﾙｰﾁﾝ
-    Dim b1 As Drawing.Graphics
-    b1 = Form03.AutoGraphics(Form03.Picture1)
-    Dim soroidoro As New Drawing.SolidBrush(ColorTranslator.FromOle(QBColor(Col)))
-    b1.DrawString(pr, Form03.Font, soroidoro, X * P1WS, Y * P1HS)
+    Using b1 As Drawing.Graphics = Form03.AutoGraphics(Form03.Picture1), soroidoro As New Drawing.SolidBrush(ColorTranslator.FromOle(QBColor(Col)))
+        b1.DrawString(pr, Form03.Font, soroidoro, X * P1WS, Y * P1HS)
+    End Using
 End Sub
 ''' <summary>
 ''' fqd 2–5 fill tables, 6 raw waveforms, 7 waveforms without the fundamental, 8 both, 9 vector

@@ -315,19 +315,9 @@ Partial Friend Class Form01
         End If
         FidMax = Val(Combo1.Text) - 1
 
-        ' Reruns the Option8 handler for the checked type, Q(15), so the extension follows the new
-        ' circuit count.
+        ' Reruns the Option8 handler for the checked type, Q(15), so the extension, and with it the
+        ' output name, follows the new circuit count.
         Option8_CheckedChanged(Option8(Q(15)), New System.EventArgs())
-
-        If Label7.Text <> "" Then
-            ' Cuts the file's name at its first "." before adding kaku, so "abc.x" becomes "abc" &
-            ' kaku.
-            If InStr(Len(Label7.Text) - Len(IO.Path.GetFileName(Label7.Text)) + 1, Label7.Text, ".") = 0 Then
-                Label7.Text = Label7.Text & kaku
-            Else
-                Label7.Text = Mid(Label7.Text, 1, InStr(Len(Label7.Text) - Len(IO.Path.GetFileName(Label7.Text)) + 1, Label7.Text, ".") - 1) & kaku
-            End If
-        End If
     End Sub
 
     Private Sub Command4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command4.Click

@@ -7,6 +7,12 @@ Partial Friend Class Form01
         If InFileName.Text <> "" And Label7.Text <> "" Then Command4.Enabled = True
     End Sub
 
+    ''' <summary>The position of the first "." in the file's own name within the path Name, or 0;
+    ''' a "." in a folder's name is passed over.</summary>
+    Private Function NameDot(ByVal Name As String) As Integer
+        NameDot = InStr(Len(Name) - Len(IO.Path.GetFileName(Name)) + 1, Name, ".")
+    End Function
+
     ''' <summary>
     ''' Keeps P and l0 in step: P is always 2 raised to l0 (256 = 2^8, 512 = 2^9, 1024 = 2^10).
     ''' Ignores the event from the button being cleared.
@@ -233,10 +239,10 @@ Partial Friend Class Form01
         If Value Then
             ' Everything from the first "." in the file's name onward is replaced by kaku. For
             ' example, "data.hm3" becomes "data.hv3"; a name without "." just gets kaku appended.
-            If InStr(Len(Label7.Text) - Len(IO.Path.GetFileName(Label7.Text)) + 1, Label7.Text, ".") = 0 Then
+            If NameDot(Label7.Text) = 0 Then
                 Label7.Text = Label7.Text & kaku
             Else
-                Label7.Text = Mid(Label7.Text, 1, InStr(Len(Label7.Text) - Len(IO.Path.GetFileName(Label7.Text)) + 1, Label7.Text, ".") - 1) & kaku
+                Label7.Text = Mid(Label7.Text, 1, NameDot(Label7.Text) - 1) & kaku
             End If
             ' Label7_Change has no Handles clause, so it runs only when called, as here.
             Label7_Change()
@@ -402,10 +408,10 @@ Partial Friend Class Form01
         If (sfNewFile.ShowDialog() = System.Windows.Forms.DialogResult.OK) Then
             ' As in Option8, the file's name is cut at its first "." before kaku is added; a "." in
             ' a folder's name stays.
-            If (InStr(Len(sfNewFile.FileName) - Len(IO.Path.GetFileName(sfNewFile.FileName)) + 1, sfNewFile.FileName, ".")) = 0 Then
+            If (NameDot(sfNewFile.FileName)) = 0 Then
                 Label7.Text = sfNewFile.FileName & kaku
             Else
-                Label7.Text = Mid(sfNewFile.FileName, 1, InStr(Len(sfNewFile.FileName) - Len(IO.Path.GetFileName(sfNewFile.FileName)) + 1, sfNewFile.FileName, ".") - 1) & kaku
+                Label7.Text = Mid(sfNewFile.FileName, 1, NameDot(sfNewFile.FileName) - 1) & kaku
             End If
             Label7_Change()
         End If

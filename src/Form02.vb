@@ -127,7 +127,7 @@ Friend Class Form02
                 T1 = T1 + Dat(j, k) ^ 2
             Next k
             T2 = CShort(Form01.V_Div.Text)
-            vrms(i) = Sqrt(T1 / P) * Vl(IIf(FidMax = 0 And k0 = 0, CH(i) - 1, (CH(i) - 1) \ (2 - k0))) / T2
+            vrms(i) = Sqrt(T1 / P) * Vl(BDftColumn(i, k0, CH)) / T2
             vr(i) = 0
             st(i) = 0
         Next i

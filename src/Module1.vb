@@ -980,8 +980,8 @@ Public Sub Main_Loop()
                 Call FFT(br, P, l0, fti, r, e)
                 For l2 = 1 To hr
                     Ar = 1
-                    bI(c_t, ph, l2) = ((r(l2) + r(P - l2))) * Vl(CH((c_t + 1) * (k0 + 1) + IIf(FidMax = 0 And k0 = 0, 1, 0)) - 1) / d1 / 1.41421 * CT(c_t) / Ir(c_t) * Ar
-                    aI(c_t, ph, l2) = ((fti(P - l2) - fti(l2))) * Vl(CH((c_t + 1) * (k0 + 1) + IIf(FidMax = 0 And k0 = 0, 1, 0)) - 1) / d1 / 1.41421 * CT(c_t) / Ir(c_t) * Ar
+                    bI(c_t, ph, l2) = ((r(l2) + r(P - l2))) * Vl(BDftColumn(c_t * 2 + 2, k0, CH)) / d1 / 1.41421 * CT(c_t) / Ir(c_t) * Ar
+                    aI(c_t, ph, l2) = ((fti(P - l2) - fti(l2))) * Vl(BDftColumn(c_t * 2 + 2, k0, CH)) / d1 / 1.41421 * CT(c_t) / Ir(c_t) * Ar
                 Next l2
                 bI0(c_t, ph) = (r(1) + r(P - 1))
                 aI0(c_t, ph) = (fti(P - 1) - fti(1))
@@ -1001,7 +1001,7 @@ Public Sub Main_Loop()
                 For l2 = 0 To P - 1
                     Irms(c_t, CW) = Irms(c_t, CW) + Dat(c_t * 3 + CW + 3, l2) ^ 2
                 Next l2
-                Irms(c_t, CW) = Math.Sqrt(Irms(c_t, CW) / P) * Vl(CH((c_t + 1) * (k0 + 1) + IIf(FidMax = 0 And k0 = 0, 1, 0)) - 1) / d1 * CT(c_t) / Ir(c_t)
+                Irms(c_t, CW) = Math.Sqrt(Irms(c_t, CW) / P) * Vl(BDftColumn(c_t * 2 + 2, k0, CH)) / d1 * CT(c_t) / Ir(c_t)
             Next c_t
         Next CW
         For l2 = 1 To hr
@@ -1306,8 +1306,8 @@ Public Sub Main_Loop3M()
                 Call FFT(br, P, l0, fti, r, e)
                 For l2 = 1 To hr
                     Ar = 1
-                    bI(c_t, ph, l2) = ((r(l2) + r(P - l2))) * Vl(CH((c_t + 1) * (k0 + 1) + IIf(FidMax = 0 And k0 = 0, 1, 0)) - 1) / d1 / 1.41421 * CT(c_t) / Ir(c_t) * Ar
-                    aI(c_t, ph, l2) = ((fti(P - l2) - fti(l2))) * Vl(CH((c_t + 1) * (k0 + 1) + IIf(FidMax = 0 And k0 = 0, 1, 0)) - 1) / d1 / 1.41421 * CT(c_t) / Ir(c_t) * Ar
+                    bI(c_t, ph, l2) = ((r(l2) + r(P - l2))) * Vl(BDftColumn(c_t * 2 + 2, k0, CH)) / d1 / 1.41421 * CT(c_t) / Ir(c_t) * Ar
+                    aI(c_t, ph, l2) = ((fti(P - l2) - fti(l2))) * Vl(BDftColumn(c_t * 2 + 2, k0, CH)) / d1 / 1.41421 * CT(c_t) / Ir(c_t) * Ar
                     bI(c_t, ph + 3, l2) = bI(c_t, ph + 3, l2) + 複素数.ImPROj(aI(c_t, ph, l2), bI(c_t, ph, l2), Math.Cos(l3 * l2), Math.Sin(l3 * l2))
                     aI(c_t, ph + 3, l2) = aI(c_t, ph + 3, l2) + 複素数.ImPRO(aI(c_t, ph, l2), bI(c_t, ph, l2), Math.Cos(l3 * l2), Math.Sin(l3 * l2))
                 Next l2
@@ -1330,7 +1330,7 @@ Public Sub Main_Loop3M()
                 For l2 = 0 To P - 1
                     Irms(c_t, CW) = Irms(c_t, CW) + Dat(c_t * 3 + CW + 3, l2) ^ 2
                 Next l2
-                Irms(c_t, CW) = Math.Sqrt(Irms(c_t, CW) / P) * Vl(CH((c_t + 1) * (k0 + 1) + IIf(FidMax = 0 And k0 = 0, 1, 0)) - 1) / d1 * CT(c_t) / Ir(c_t)
+                Irms(c_t, CW) = Math.Sqrt(Irms(c_t, CW) / P) * Vl(BDftColumn(c_t * 2 + 2, k0, CH)) / d1 * CT(c_t) / Ir(c_t)
             Next c_t
         Next CW
         For l2 = 1 To hr
@@ -1657,7 +1657,7 @@ Public Sub BDftinput(ByRef k0 As Single, ByRef CH() As Short, ByRef D(,) As Sing
     For c = 0 To (FidMax * 2 + 3) Step 2 - k0
         ra = c + c \ 2
         m = 0
-        If FidMax = 0 And k0 = 0 Then cab = CH(c) - 1 Else cab = (CH(c) - 1) \ (2 - k0)
+        cab = BDftColumn(c, k0, CH)
         For l = 0 To P
             ' Example: Pl(l) = 12.25 gives Fdt(12) + (Fdt(13) - Fdt(12)) * 0.25.
             D(ra, l) = Fdt(Int(Pl(l)), cab) + (Fdt(Int(Pl(l)) + 1, cab) - Fdt(Int(Pl(l)), cab)) * (Pl(l) - Int(Pl(l)))
@@ -1668,6 +1668,13 @@ Public Sub BDftinput(ByRef k0 As Single, ByRef CH() As Short, ByRef D(,) As Sing
     Next c
     GP = 0
 End Sub
+''' <summary>
+''' The Fdt column that BDftinput reads for row slot c, whose channel ranges scale it: CH(c) - 1 for
+''' a single feeder with k0 = 0, otherwise (CH(c) - 1) \ (2 - k0).
+''' </summary>
+Public Function BDftColumn(ByVal c As Short, ByVal k0 As Single, ByVal CH() As Short) As Integer
+    If FidMax = 0 And k0 = 0 Then BDftColumn = CH(c) - 1 Else BDftColumn = (CH(c) - 1) \ (2 - k0)
+End Function
 ''' <summary>
 ''' Fills Pl(0..P) with Pl(0) = ST and Pl(P) = SE, so Pl needs P+1 elements. Example: ST = 100, SE =
 ''' 300.5, P = 256 gives a step of 0.7832 samples.

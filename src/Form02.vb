@@ -257,7 +257,7 @@ Friend Class Form02
         For j = 0 To FidMax * 2 + 3 Step 2 - k0
             ' Adding 1e-20 avoids division by zero; a True comparison is -1, so a negative abec
             ' subtracts pi to fix the quadrant.
-            ben(j) = Atan(bbec(j) / (abec(j) + 1.0E-20)) + ((abec(j) < 0) * 3.1415925!)
+            ben(j) = Atan(bbec(j) / (abec(j) + 1.0E-20)) + ((abec(j) < 0) * Pi)
         Next j
         If Not Q(2) = 2 And Not Q(2) = 4 Then
             y0 = VBL2
@@ -350,7 +350,7 @@ Friend Class Form02
         Call F2_Lin(x1, yy1, X2, yy2, L, c)
         ' KK points back along the shaft; a True comparison is -1 and adds -pi. The two 50-twip
         ' heads sit at +/-0.5 rad.
-        KK = Atan((y2 - y1) / ((X2 - x1) + 1.0E-20)) + ((X2 >= x1) * 3.1415925!)
+        KK = Atan((y2 - y1) / ((X2 - x1) + 1.0E-20)) + ((X2 >= x1) * Pi)
         L = 0
         Call F2_Lin(X2, yy2, X2 + 50 * Math.Cos(KK + 0.5), yy2 - 50 * Math.Sin(KK + 0.5), L, c)
         Call F2_Lin(X2, yy2, X2 + 50 * Math.Cos(KK - 0.5), yy2 - 50 * Math.Sin(KK - 0.5), L, c)

@@ -27,14 +27,14 @@ Module 複素数
     ''' result gains π if b &gt;= 0 and loses π if b &lt; 0. For example, a = -1, b = 1 gives 3π/4.
     ''' </summary>
     Function ImARG(ByRef a As Single, ByRef b As Single) As Single
-        ImARG = Math.Atan(b / (a + 1.0E-20)) - CShort(a < 0) * 3.1415925F * (CShort(b < 0) * 2 + 1)
+        ImARG = Math.Atan(b / (a + 1.0E-20)) - CShort(a < 0) * Pi * (CShort(b < 0) * 2 + 1)
     End Function
     ''' <summary>
     ''' Arguments are (imaginary, real). For a &lt; 0 it always adds π, so a = -1, b = -1 gives
     ''' 5π/4.
     ''' </summary>
     Function ImAtn(ByRef b As Single, ByRef a As Single) As Single
-        ImAtn = Math.Atan(b / (a + 1.0E-20)) - CShort(a < 0) * 3.1415925F
+        ImAtn = Math.Atan(b / (a + 1.0E-20)) - CShort(a < 0) * Pi
     End Function
     Function CBLB_Int(ByVal Dt As Short) As Short
         Dim St_Pib As String

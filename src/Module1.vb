@@ -155,7 +155,7 @@ Public Sub Data_Print(ByRef fqd As Short)
                 Call Vectol(db2, sb2, xnull, k0, x1, t, Q, vecLen)
                 F03_Col = 0
 
-                Call cha(F03_Col, CShort((n1 * 16 + 10) * 8), CShort((12 + lm * 10) * 15), Str(lj) & "次")
+                Call cha(F03_Col, (n1 * 16 + 10) * 8, (12 + lm * 10) * 15, Str(lj) & "次")
             Next lm
         Next
         F03_Col = 10
@@ -340,9 +340,9 @@ table_save:
         Next
     End If
     '
-    Form03.Grid01.RowCount = CLng(hr) \ 2 + 1
-    Form03.Grid02.RowCount = CLng(hr) \ 2 + 1
-    For mg = 1 To CShort(hr)
+    Form03.Grid01.RowCount = hr \ 2 + 1
+    Form03.Grid02.RowCount = hr \ 2 + 1
+    For mg = 1 To hr
         ' Odd orders go to Grid01 and even to Grid02; orders 1 and 2 share row 0, and orders 3 and
         ' 4 share row 1.
         l2 = (mg + 1) \ 2 - 1
@@ -397,7 +397,7 @@ table_save:
 
     If fqd >= 2 And fqd <= 4 Then
         ' Row hr \ 2 of Grid02 lies past the last even order, so the totals overwrite no data.
-        l2 = CLng(hr) \ 2
+        l2 = hr \ 2
         Form03.Grid02.Item(0, l2).Value = "総合"
 
         If fqd = 2 Then
@@ -417,15 +417,15 @@ table_save:
         End If
     Else
         For n4 = 0 To 3
-            l2 = CLng(hr) \ 2
+            l2 = hr \ 2
             Form03.Grid02.Item(n4, l2).Value = ""
         Next
     End If
     If fqd >= 2 And fqd <= 4 Then
-        Form03.Grid01.RowCount = CLng(hr) \ 2 + 2
-        l2 = CLng(hr) \ 2 + 1
+        Form03.Grid01.RowCount = hr \ 2 + 2
+        l2 = hr \ 2 + 1
         Form03.Grid01.Item(0, l2).Value = "実効値"
-        l2 = CLng(hr) \ 2 + 1
+        l2 = hr \ 2 + 1
         If fqd = 2 Then
             Form03.Grid01.Item(1, l2).Value = VB6.Format((Vrms(0) + Vrms(1) + Vrms(2)) / 3, "####0.0V")
             Form03.Grid01.Item(2, l2).Value = ""
@@ -442,14 +442,14 @@ table_save:
             Next
         End If
     Else
-        Form03.Grid01.RowCount = CLng(hr) \ 2 + 1
+        Form03.Grid01.RowCount = hr \ 2 + 1
     End If
 
     If fqd >= 2 And fqd <= 4 Then
-        Form03.Grid02.RowCount = CLng(hr) \ 2 + 2
-        l2 = CLng(hr) \ 2 + 1
+        Form03.Grid02.RowCount = hr \ 2 + 2
+        l2 = hr \ 2 + 1
         Form03.Grid02.Item(0, l2).Value = "全歪"
-        l2 = CLng(hr) \ 2 + 1
+        l2 = hr \ 2 + 1
         If fqd = 2 Then
             Form03.Grid02.Item(1, l2).Value = ""
             Form03.Grid02.Item(2, l2).Value = ""
@@ -470,7 +470,7 @@ table_save:
 
         End If
     Else
-        Form03.Grid02.RowCount = CLng(hr) \ 2 + 1
+        Form03.Grid02.RowCount = hr \ 2 + 1
     End If
 
     Form03.Grid01.Visible = True
@@ -581,19 +581,19 @@ Public Sub DatSave3M(ByRef acunt As Short)
     ' Each of files 2, 3 and 4 receives the same RMS block.
     If Q(15) = 2 Or Q(15) = 3 Then
         For n1 = 0 To 2
-            Q1 = CSng(Vrms3(0) / acunt)
-            FilePut(2 + (n1), CSng(Q1))
-            Q1 = CSng(Vrms3(1) / acunt)
-            FilePut(2 + (n1), CSng(Q1))
-            Q1 = CSng(Vrms3(2) / acunt)
-            FilePut(2 + (n1), CSng(Q1))
+            Q1 = Vrms3(0) / acunt
+            FilePut(2 + (n1), Q1)
+            Q1 = Vrms3(1) / acunt
+            FilePut(2 + (n1), Q1)
+            Q1 = Vrms3(2) / acunt
+            FilePut(2 + (n1), Q1)
             For n4 = 0 To FidMax
-                Q1 = CSng(Irms3(n4, 0) / acunt)
-                FilePut(2 + (n1), CSng(Q1))
-                Q1 = CSng(Irms3(n4, 2) / acunt)
-                FilePut(2 + (n1), CSng(Q1))
-                Q1 = CSng(Irms3(n4, 1) / acunt)
-                FilePut(2 + (n1), CSng(Q1))
+                Q1 = Irms3(n4, 0) / acunt
+                FilePut(2 + (n1), Q1)
+                Q1 = Irms3(n4, 2) / acunt
+                FilePut(2 + (n1), Q1)
+                Q1 = Irms3(n4, 1) / acunt
+                FilePut(2 + (n1), Q1)
             Next n4
         Next n1
     End If
@@ -650,13 +650,13 @@ Public Sub DatSave(ByRef acunt As Short)
     End If
     For l2 = 1 To r2 Step nstep
         Q1 = vta(l2) / acunt
-        FilePut(2, CSng(Q1))
+        FilePut(2, Q1)
         vta(l2) = 0
     Next l2
     For n4 = 0 To FidMax
         For l2 = 1 To r2 Step nstep
             Q1 = ita(n4, l2) / acunt
-            FilePut(2, CSng(Q1))
+            FilePut(2, Q1)
             ita(n4, l2) = 0
         Next l2
         For l2 = 1 To r2 Step nstep
@@ -689,20 +689,20 @@ Public Sub DatSave(ByRef acunt As Short)
     Next l2
 
     If Q(15) = 2 Or Q(15) = 3 Then
-        Q1 = CSng(Vrms3(0) / acunt)
-        FilePut(2, CSng(Q1))
-        Q1 = CSng(Vrms3(1) / acunt)
-        FilePut(2, CSng(Q1))
-        Q1 = CSng(Vrms3(2) / acunt)
-        FilePut(2, CSng(Q1))
+        Q1 = Vrms3(0) / acunt
+        FilePut(2, Q1)
+        Q1 = Vrms3(1) / acunt
+        FilePut(2, Q1)
+        Q1 = Vrms3(2) / acunt
+        FilePut(2, Q1)
         For n4 = 0 To FidMax
             ' Current RMS values go out in phase order 0, 2, 1.
-            Q1 = CSng(Irms3(n4, 0) / acunt)
-            FilePut(2, CSng(Q1))
-            Q1 = CSng(Irms3(n4, 2) / acunt)
-            FilePut(2, CSng(Q1))
-            Q1 = CSng(Irms3(n4, 1) / acunt)
-            FilePut(2, CSng(Q1))
+            Q1 = Irms3(n4, 0) / acunt
+            FilePut(2, Q1)
+            Q1 = Irms3(n4, 2) / acunt
+            FilePut(2, Q1)
+            Q1 = Irms3(n4, 1) / acunt
+            FilePut(2, Q1)
         Next n4
     End If
     Vrms3(0) = 0 : Vrms3(1) = 0 : Vrms3(2) = 0
@@ -741,10 +741,10 @@ Public Sub FFT(ByRef rd() As Short, ByRef P As Single, ByRef l0 As Short, ByRef 
                 a = k * 2 * m2 + j
                 B = (a + m2)
                 y = j * p2
-                ftr = fftr(a) + fftr(B) * wr(CShort(y)) - ffti(B) * wi(CShort(y))
-                fti = ffti(a) + fftr(B) * wi(CShort(y)) + ffti(B) * wr(CShort(y))
-                ggr = fftr(a) - fftr(B) * wr(CShort(y)) + ffti(B) * wi(CShort(y))
-                ggi = ffti(a) - fftr(B) * wi(CShort(y)) - ffti(B) * wr(CShort(y))
+                ftr = fftr(a) + fftr(B) * wr(y) - ffti(B) * wi(y)
+                fti = ffti(a) + fftr(B) * wi(y) + ffti(B) * wr(y)
+                ggr = fftr(a) - fftr(B) * wr(y) + ffti(B) * wi(y)
+                ggi = ffti(a) - fftr(B) * wi(y) - ffti(B) * wr(y)
                 ' All four results are computed from the old values before any is stored; writing
                 ' fftr(a) earlier would corrupt ggr and ggi.
                 fftr(a) = ftr
@@ -819,7 +819,7 @@ Public Sub fkpr(ByRef ymg() As Single)
             y1 = x - Dat(I3, 0) / 500 * 128 / 2 / Zoom
             x2 = 10 + 210 * lz
             If CW = 0 Then msg = "V" Else msg = "I"
-            Call cha(F03_Col, x2, CShort(x - 110), msg & Mid(Str(lz + 1), 2, 1))
+            Call cha(F03_Col, x2, x - 110, msg & Mid(Str(lz + 1), 2, 1))
             m9(0).X = x2
             m9(0).Y = y1
             For tm = 1 To P
@@ -1020,7 +1020,7 @@ Public Sub Main_Loop()
                 Next c_t
                 VdSum = VdSum + VDt(l2, ph)
                 For c_t = 0 To FidMax
-                    FPt(c_t) = CDbl(FPt(c_t) + IDt(c_t, l2, ph))
+                    FPt(c_t) = FPt(c_t) + IDt(c_t, l2, ph)
                 Next c_t
                 ' This runs after IDt and FPt were taken, so the √3 factor reaches only the power
                 ' and angle sums below and later uses of aI and bI.
@@ -1041,10 +1041,10 @@ Public Sub Main_Loop()
                 For c_t = 0 To FidMax
                     ' FPtB sums a_v*a_i + b_v*b_i, the active part. VPtB sums a_v*b_i - b_v*a_i,
                     ' which is positive when current leads voltage. Rt is the angle between them.
-                    FPtB(c_t) = CDbl(FPtB(c_t) + AV(ph, l2) * aI(c_t, ph, l2) + bV(ph, l2) * bI(c_t, ph, l2))
-                    VPtB(c_t) = CDbl(VPtB(c_t) + AV(ph, l2) * bI(c_t, ph, l2) - bV(ph, l2) * aI(c_t, ph, l2))
-                    v3B(c_t) = CDbl(v3B(c_t) + wc * aI(c_t, ph, l2) + ns * bI(c_t, ph, l2))
-                    V5B(c_t) = CDbl(V5B(c_t) + wc * bI(c_t, ph, l2) - ns * aI(c_t, ph, l2))
+                    FPtB(c_t) = FPtB(c_t) + AV(ph, l2) * aI(c_t, ph, l2) + bV(ph, l2) * bI(c_t, ph, l2)
+                    VPtB(c_t) = VPtB(c_t) + AV(ph, l2) * bI(c_t, ph, l2) - bV(ph, l2) * aI(c_t, ph, l2)
+                    v3B(c_t) = v3B(c_t) + wc * aI(c_t, ph, l2) + ns * bI(c_t, ph, l2)
+                    V5B(c_t) = V5B(c_t) + wc * bI(c_t, ph, l2) - ns * aI(c_t, ph, l2)
                 Next c_t
             Next ph
             ' VdSum gains phase 2 here, and vt divides by k2 + 1, so k2 + 1 must equal the number
@@ -1054,7 +1054,7 @@ Public Sub Main_Loop()
                 VdSum = VdSum + VDt(l2, 2)
                 For c_t = 0 To FidMax
                     IDt(c_t, l2, 2) = Math.Sqrt(aI(c_t, 2, l2) ^ 2 + bI(c_t, 2, l2) ^ 2)
-                    FPt(c_t) = CDbl(FPt(c_t) + IDt(c_t, l2, 2))
+                    FPt(c_t) = FPt(c_t) + IDt(c_t, l2, 2)
                 Next c_t
                 If l2 = 1 Then V1r(2) = Math.Atan(bV(2, l2) / (AV(2, l2) + 10 ^ -20)) - (AV(2, l2) < 0) * Pi
                 ws = V1r(2) * l2 : wc = Math.Cos(ws) : ns = Math.Sin(ws)
@@ -1070,7 +1070,7 @@ Public Sub Main_Loop()
             wt0(l2) = VRe
             va0(l2) = VIm
             For c_t = 0 To FidMax
-                IT(c_t, l2) = CDbl(FPt(c_t) / (k2 + 1))
+                IT(c_t, l2) = FPt(c_t) / (k2 + 1)
                 If FPtB(c_t) >= 0 Then Ofs = 0 Else If VPtB(c_t) > 0 Then Ofs = 180 Else Ofs = -180
                 Rt(c_t, l2) = CSng(Math.Atan(VPtB(c_t) / (FPtB(c_t) + 10 ^ -20)) * 180 / Pi + Ofs)
 
@@ -1346,7 +1346,7 @@ Public Sub Main_Loop3M()
                 Next c_t
                 VdSum = VdSum + VDt(l2, ph)
                 For c_t = 0 To FidMax
-                    FPt(c_t) = CDbl(FPt(c_t) + IDt(c_t, l2, ph))
+                    FPt(c_t) = FPt(c_t) + IDt(c_t, l2, ph)
                 Next c_t
                 ' Turns each current vector by Q8 degrees and scales it by √3; Q8 = 30 adds 0.5236
                 ' rad.
@@ -1368,10 +1368,10 @@ Public Sub Main_Loop3M()
             For ph = 0 To k0
                 ws = V1r(ph) * l2 : wc = Math.Cos(ws) : ns = Math.Sin(ws)
                 For c_t = 0 To FidMax
-                    FPtB(c_t) = CDbl(FPtB(c_t) + AV(ph, l2) * aI(c_t, ph, l2) + bV(ph, l2) * bI(c_t, ph, l2))
-                    VPtB(c_t) = CDbl(VPtB(c_t) + AV(ph, l2) * bI(c_t, ph, l2) - bV(ph, l2) * aI(c_t, ph, l2))
-                    v3B(c_t) = CDbl(v3B(c_t) + wc * aI(c_t, ph, l2) + ns * bI(c_t, ph, l2))
-                    V5B(c_t) = CDbl(V5B(c_t) + wc * bI(c_t, ph, l2) - ns * aI(c_t, ph, l2))
+                    FPtB(c_t) = FPtB(c_t) + AV(ph, l2) * aI(c_t, ph, l2) + bV(ph, l2) * bI(c_t, ph, l2)
+                    VPtB(c_t) = VPtB(c_t) + AV(ph, l2) * bI(c_t, ph, l2) - bV(ph, l2) * aI(c_t, ph, l2)
+                    v3B(c_t) = v3B(c_t) + wc * aI(c_t, ph, l2) + ns * bI(c_t, ph, l2)
+                    V5B(c_t) = V5B(c_t) + wc * bI(c_t, ph, l2) - ns * aI(c_t, ph, l2)
                 Next c_t
             Next ph
             vt(l2) = VdSum / (k2 + 1)
@@ -1380,7 +1380,7 @@ Public Sub Main_Loop3M()
             wt0(l2) = VRe
             va0(l2) = VIm
             For c_t = 0 To FidMax
-                IT(c_t, l2) = CDbl(FPt(c_t) / (k2 + 1))
+                IT(c_t, l2) = FPt(c_t) / (k2 + 1)
                 If FPtB(c_t) >= 0 Then Ofs = 0 Else If VPtB(c_t) > 0 Then Ofs = 180 Else Ofs = -180
                 Rt(c_t, l2) = CSng(Math.Atan(VPtB(c_t) / (FPtB(c_t) + 10 ^ -20)) * 180 / Pi + Ofs)
 

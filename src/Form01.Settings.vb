@@ -19,8 +19,7 @@ Partial Friend Class Form01
     ''' </summary>
     Private Sub Option1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Option1.CheckedChanged
         Dim Eventindex As Short = Option1.GetIndex(eventSender)
-        Dim Value As Boolean = eventSender.Checked
-        If Value = False Then Exit Sub
+        If Not eventSender.Checked Then Exit Sub
 
         If Eventindex = 0 Then
             P = 256
@@ -55,15 +54,11 @@ Partial Friend Class Form01
     End Sub
 
     Private Sub Option2_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Option2.CheckedChanged
-        Dim Eventindex As Short
-        Dim Value As Boolean
-        Value = eventSender.Checked
-        If Not Value Then Exit Sub
-        Eventindex = Option2.GetIndex(eventSender)
+        If Not eventSender.Checked Then Exit Sub
+        Dim Eventindex As Short = Option2.GetIndex(eventSender)
         ' Indices 1, 2 and 4 enable the Frame6 and Frame4 groups and set P3F; any other index
         ' disables them.
-        Value = Eventindex = 2 Or Eventindex = 1 Or Eventindex = 4
-        If Value Then
+        If Eventindex = 2 Or Eventindex = 1 Or Eventindex = 4 Then
             Frame6.Enabled = True : Frame4.Enabled = True
             For Index As Short = 0 To 3
                 Option4(Index).Enabled = True
@@ -86,8 +81,7 @@ Partial Friend Class Form01
             P3F = 0
         End If
 
-        Value = Eventindex = 3
-        If Value Then
+        If Eventindex = 3 Then
             Frame9.Enabled = True
             For Index As Short = 0 To 4
                 Option9(Index).Enabled = True
@@ -107,20 +101,14 @@ Partial Friend Class Form01
 
     Private Sub Option3_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Option3.CheckedChanged
 
-        Dim Eventindex As Short
-        Dim Value As Boolean
-        Value = eventSender.Checked
-        If Not Value Then Exit Sub
-        Eventindex = Option3.GetIndex(eventSender)
+        If Not eventSender.Checked Then Exit Sub
+        Dim Eventindex As Short = Option3.GetIndex(eventSender)
         ' CH(0) to CH(3) hold 1-based channel numbers, and option index = CH - 1. If another group
         ' already holds the chosen channel, it takes this group's old channel, so the four stay
         ' distinct.
-        Value = CH(1) = Eventindex + 1
-        If Value Then Option4(CH(0) - 1).Checked = True
-        Value = CH(2) = Eventindex + 1
-        If Value Then Option5(CH(0) - 1).Checked = True
-        Value = CH(3) = Eventindex + 1
-        If Value Then Option6(CH(0) - 1).Checked = True
+        If CH(1) = Eventindex + 1 Then Option4(CH(0) - 1).Checked = True
+        If CH(2) = Eventindex + 1 Then Option5(CH(0) - 1).Checked = True
+        If CH(3) = Eventindex + 1 Then Option6(CH(0) - 1).Checked = True
         System.Windows.Forms.Application.DoEvents()
 
         ' CH(0) is updated last. The cascaded handler reads the old CH(0) as the channel to swap
@@ -130,52 +118,33 @@ Partial Friend Class Form01
 
     Private Sub Option4_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Option4.CheckedChanged
 
-        Dim Eventindex As Short
-        Dim Value As Boolean
-        Value = eventSender.Checked
-        If Not Value Then Exit Sub
-        Eventindex = Option4.GetIndex(eventSender)
+        If Not eventSender.Checked Then Exit Sub
+        Dim Eventindex As Short = Option4.GetIndex(eventSender)
         ' Same swap rule as Option3: the group that held this channel receives CH(1)'s old value.
-        Value = CH(0) = Eventindex + 1
-        If Value Then Option3(CH(1) - 1).Checked = True
-        Value = CH(2) = Eventindex + 1
-        If Value Then Option5(CH(1) - 1).Checked = True
-        Value = CH(3) = Eventindex + 1
-        If Value Then Option6(CH(1) - 1).Checked = True
+        If CH(0) = Eventindex + 1 Then Option3(CH(1) - 1).Checked = True
+        If CH(2) = Eventindex + 1 Then Option5(CH(1) - 1).Checked = True
+        If CH(3) = Eventindex + 1 Then Option6(CH(1) - 1).Checked = True
         CH(1) = Eventindex + 1
     End Sub
 
     Private Sub Option5_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Option5.CheckedChanged
-        Dim Eventindex As Short
-        Dim Value As Boolean
-        Value = eventSender.Checked
-
-        If Not Value Then Exit Sub
-        Eventindex = Option5.GetIndex(eventSender)
+        If Not eventSender.Checked Then Exit Sub
+        Dim Eventindex As Short = Option5.GetIndex(eventSender)
         ' Same swap rule; CH(2) must still hold its old value while the other handlers run.
-        Value = CH(1) = Eventindex + 1
-        If Value Then Option4(CH(2) - 1).Checked = True
-        Value = CH(0) = Eventindex + 1
-        If Value Then Option3(CH(2) - 1).Checked = True
-        Value = CH(3) = Eventindex + 1
-        If Value Then Option6(CH(2) - 1).Checked = True
+        If CH(1) = Eventindex + 1 Then Option4(CH(2) - 1).Checked = True
+        If CH(0) = Eventindex + 1 Then Option3(CH(2) - 1).Checked = True
+        If CH(3) = Eventindex + 1 Then Option6(CH(2) - 1).Checked = True
         CH(2) = Eventindex + 1
 
     End Sub
 
     Private Sub Option6_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Option6.CheckedChanged
-        Dim Eventindex As Short
-        Dim Value As Boolean
-        Value = eventSender.Checked
-        If Not Value Then Exit Sub
-        Eventindex = Option6.GetIndex(eventSender)
+        If Not eventSender.Checked Then Exit Sub
+        Dim Eventindex As Short = Option6.GetIndex(eventSender)
         ' Same swap rule; CH(3) is written only after any swap has fired.
-        Value = CH(1) = Eventindex + 1
-        If Value Then Option4(CH(3) - 1).Checked = True
-        Value = CH(2) = Eventindex + 1
-        If Value Then Option5(CH(3) - 1).Checked = True
-        Value = CH(0) = Eventindex + 1
-        If Value Then Option3(CH(3) - 1).Checked = True
+        If CH(1) = Eventindex + 1 Then Option4(CH(3) - 1).Checked = True
+        If CH(2) = Eventindex + 1 Then Option5(CH(3) - 1).Checked = True
+        If CH(0) = Eventindex + 1 Then Option3(CH(3) - 1).Checked = True
         CH(3) = Eventindex + 1
         LoodFG = 1
 
@@ -190,41 +159,33 @@ Partial Friend Class Form01
     End Sub
 
     Private Sub Option8_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Option8.CheckedChanged
-        Dim Eventindex As Short
-        Dim Value As Boolean
-        Value = eventSender.Checked
-        If Not Value Then Exit Sub
-        Eventindex = Option8.GetIndex(eventSender)
+        If Not eventSender.Checked Then Exit Sub
+        Dim Eventindex As Short = Option8.GetIndex(eventSender)
         ' hr is 99 for every type except index 4, which sets it to 256 below.
         hr = 99
-        Value = Option8(0).Checked
-        If Value Then
+        If Option8(0).Checked Then
             ' Str puts a leading space before a non-negative number, and Mid(..., 2) drops it.
             ' With FidMax = 2 the result is ".hm3".
             kaku = ".hm" & Mid(Str(FidMax + 1), 2)
             Option1(0).Enabled = True : Option1(1).Enabled = True
             Q(15) = 0
         Else
-            Value = Option8(1).Checked
-            If Value Then
+            If Option8(1).Checked Then
                 kaku = ".ha4"
                 Option1(0).Enabled = True : Option1(1).Enabled = True
                 Q(15) = 1
             Else
-                Value = Option8(2).Checked
-                If Value Then
+                If Option8(2).Checked Then
                     kaku = ".ha5"
                     Option1(0).Enabled = True : Option1(1).Enabled = True
                     Q(15) = 2
                 Else
-                    Value = Option8(3).Checked
-                    If Value Then
+                    If Option8(3).Checked Then
                         kaku = ".hv" & Mid(Str(FidMax + 1), 2)
                         Option1(0).Enabled = True : Option1(1).Enabled = True
                         Q(15) = 3
                     Else
-                        Value = Option8(4).Checked
-                        If Value Then
+                        If Option8(4).Checked Then
                             kaku = ".hn" & Mid(Str(FidMax + 1), 2)
                             ' This type forces 1024 points and locks out 256 and 512.
                             Option1(2).Checked = True
@@ -235,8 +196,7 @@ Partial Friend Class Form01
                 End If
             End If
         End If
-        Value = Label7.Text <> ""
-        If Value Then
+        If Label7.Text <> "" Then
             ' Everything from the first "." in the file's name onward is replaced by kaku. For
             ' example, "data.hm3" becomes "data.hv3"; a name without "." just gets kaku appended.
             If NameDot(Label7.Text) = 0 Then
@@ -253,11 +213,8 @@ Partial Friend Class Form01
     End Sub
 
     Private Sub Option9_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Option9.CheckedChanged
-        Dim Eventindex As Short
-        Dim Value As Boolean
-        Value = eventSender.Checked
-        If Not Value Then Exit Sub
-        Eventindex = Option9.GetIndex(eventSender)
+        If Not eventSender.Checked Then Exit Sub
+        Dim Eventindex As Short = Option9.GetIndex(eventSender)
         Q(8) = Eventindex
         ' Narrow turns full-width digits into half-width ones so Val can read them. Val stops at
         ' the first character that is not numeric.
@@ -267,16 +224,12 @@ Partial Friend Class Form01
     Private Sub text1_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text1.Leave
         Dim Eventindex As Short = Text1.GetIndex(eventSender)
 
-        Dim Value As Boolean
         ' A blank or zero entry (Val gives 0) is replaced by a default before dividing, so the 0.2
         ' / x below never divides by zero.
-        Value = Val(Text1(0).Text) = 0
-        If Value Then Text1(0).Text = 0.1
-        Value = Val(Text1(1).Text) = 0
-        If Value Then Text1(1).Text = 20
+        If Val(Text1(0).Text) = 0 Then Text1(0).Text = 0.1
+        If Val(Text1(1).Text) = 0 Then Text1(1).Text = 20
 
-        Value = Eventindex = 0
-        If Value Then
+        If Eventindex = 0 Then
             Ir(0) = Val(Text1(0).Text)
             ' The two boxes are kept reciprocal with product 0.2: 0.1 in Text1(0) gives 2 in
             ' Text1(1). Ir(0) always comes from Text1(0).
@@ -298,11 +251,8 @@ Partial Friend Class Form01
     Private Sub Text10_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text10.Leave
         Dim Eventindex As Short = Text10.GetIndex(eventSender)
         Dim Index As Short
-        Dim Value As Boolean
-        Value = Val(Text10(Eventindex).Text) = 0
-        If Value Then Text10(Eventindex).Text = 1
-        Value = Eventindex < 8
-        If Value Then
+        If Val(Text10(Eventindex).Text) = 0 Then Text10(Eventindex).Text = 1
+        If Eventindex < 8 Then
             ' Copies this value into every later box up to index 8. Each copy raises TextChanged,
             ' so the matching CT entries update too.
             For Index = Eventindex + 1 To 8
@@ -321,11 +271,8 @@ Partial Friend Class Form01
     Private Sub Text11_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text11.Leave
         Dim Eventindex As Short = Text11.GetIndex(eventSender)
         Dim Index As Short
-        Dim Value As Boolean
-        Value = Val(Text11(Eventindex).Text) = 0
-        If Value Then Text11(Eventindex).Text = 0.1
-        Value = Eventindex < 8
-        If Value Then
+        If Val(Text11(Eventindex).Text) = 0 Then Text11(Eventindex).Text = 0.1
+        If Eventindex < 8 Then
             ' Copying raises TextChanged for each later box, so their Ir entries follow.
             For Index = Eventindex + 1 To 8
                 Text11(Index).Text = Text11(Eventindex).Text
@@ -343,10 +290,8 @@ Partial Friend Class Form01
         Dim Eventindex As Short = Text2.GetIndex(eventSender)
 
 
-        Dim Value As Boolean
-        Value = Val(Text2(Eventindex).Text) = 0
         ' Setting the text raises TextChanged, so PT becomes 60.
-        If Value Then Text2(Eventindex).Text = 60
+        If Val(Text2(Eventindex).Text) = 0 Then Text2(Eventindex).Text = 60
     End Sub
 
     Private Sub Text3_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text3.TextChanged
@@ -355,9 +300,7 @@ Partial Friend Class Form01
     End Sub
 
     Private Sub text3_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text3.Leave
-        Dim Value As Boolean
-        Value = Val(Text3.Text) = 0
-        If Value Then Text3.Text = 1
+        If Val(Text3.Text) = 0 Then Text3.Text = 1
     End Sub
 
     Private Sub Text4_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text4.TextChanged

@@ -1164,9 +1164,8 @@ Public Sub Main_Loop()
         Loop Until Form03.Command5.Text = "中断"
         H2 = H2 + 1
     Loop While H2 < CDbl(Form01.Label36(2).Text) Or H2 < FileN_Max
-    Dim Tdg(0) As Integer
     ' Closes file 2; End below terminates the application, so no caller of Main_Loop resumes.
-    Tdg(0) = 2 : FileClose(Tdg)
+    FileClose(2)
     '
     Form01.Visible = True
     Form03.Close()
@@ -1464,8 +1463,7 @@ Public Sub Main_Loop3M()
         Loop Until Form03.Command5.Text = "中断"
         H2 = H2 + 1
     Loop While H2 < CDbl(Form01.Label36(2).Text) Or H2 < FileN_Max
-    Dim Tdg(0) As Integer
-    Tdg(0) = 2 : FileClose(Tdg)
+    FileClose(2)
     '
     Form01.Visible = True
     Form03.Close()

@@ -2,18 +2,7 @@
 Partial Friend Class Form01
 	Inherits System.Windows.Forms.Form
 
-	''' <summary>
-	''' The DesignerGenerated attribute hands this partial class to the Windows Forms designer,
-	''' which rewrites the field list whenever the form is edited, so declarations changed by hand
-	''' here can be lost. The attribute also makes the VB compiler add a constructor that calls
-	''' InitializeComponent when the class defines none.
-	''' </summary>
 	Public ToolTip1 As System.Windows.Forms.ToolTip
-	''' <summary>
-	''' Timers of this type raise Tick on the UI thread. A slow Tick handler therefore freezes the
-	''' form. A tick also cannot cut into another running handler unless that handler pumps
-	''' messages, for example through DoEvents.
-	''' </summary>
 	Public WithEvents Timer2 As System.Windows.Forms.Timer
 	Public WithEvents _Label25_7 As System.Windows.Forms.Label
 	Public WithEvents _Label26_1 As System.Windows.Forms.Label
@@ -90,16 +79,7 @@ Partial Friend Class Form01
 	Public WithEvents Button1 As System.Windows.Forms.Button
 	Public WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
 
-	''' <summary>
-	''' Components added to this container are disposed together with the form. Anything created
-	''' outside it must be disposed separately.
-	''' </summary>
 	Private components As System.ComponentModel.IContainer
 
-	''' <summary>
-	''' Dim at class level makes this a Private field. It starts as Nothing, not as an empty string.
-	''' The VB = operator treats the two alike, but reading a member such as Length before the first
-	''' assignment throws NullReferenceException.
-	''' </summary>
 	Dim kaku As String
 End Class

@@ -43,9 +43,6 @@ Module 複素数
         CBLB_Int = Val("&H" & Right(St_Pib, 2) + Left(St_Pib, 2))
     End Function
     Public Structure Hed
-        ''' <summary>
-        ''' VBFixedString(12) makes file reads and writes of this field use exactly 12 characters.
-        ''' </summary>
         <VBFixedString(12)> Dim Dt As String     ' &h00-0b  12 Bytes
     End Structure
 End Module

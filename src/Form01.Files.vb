@@ -462,8 +462,6 @@ Partial Friend Class Form01
     End Sub
 
     Private Sub Form01_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-        Dim rtn As Short
-        Dim died As Short
         Dim i As Short
         Dim j As Short
 
@@ -493,8 +491,7 @@ Partial Friend Class Form01
 
         Msg = Msg & vbCr & vbCr & "このソフトは、例示開発センター 佐藤が作りました。"
         Msg = Msg & vbCr & vbCr & "       http://www.sample-tools.example/"
-        rtn = MsgBox(Msg, 0, "ソフトウェアについて")
-        died = 1
+        MsgBox(Msg, 0, "ソフトウェアについて")
 
         P = 1024
         l0 = 10
@@ -547,9 +544,6 @@ Partial Friend Class Form01
 
     End Sub
 
-    ''' <summary>
-    ''' End stops the whole program, including any other open forms.
-    ''' </summary>
     Private Sub Form01_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         End
     End Sub

@@ -102,8 +102,8 @@ bTypeAveContinue:
 End Sub
 Public Sub cha(ByVal Col As Short, ByRef X As Short, ByRef Y As Short, ByRef pr As String)
     '文字表示ﾙｰﾁﾝ
-    Using b1 As Drawing.Graphics = Form03.AutoGraphics(Form03.Picture1), soroidoro As New Drawing.SolidBrush(ColorTranslator.FromOle(QBColor(Col)))
-        b1.DrawString(pr, Form03.Font, soroidoro, X * P1WS, Y * P1HS)
+    Using g As Drawing.Graphics = Form03.AutoGraphics(Form03.Picture1), myBrush As New Drawing.SolidBrush(ColorTranslator.FromOle(QBColor(Col)))
+        g.DrawString(pr, Form03.Font, myBrush, X * P1WS, Y * P1HS)
     End Using
 End Sub
 ''' <summary>

@@ -1563,8 +1563,7 @@ End Sub
 ''' </summary>
 Public Function x_clos(ByRef f0 As Short, ByRef CH As Short, ByRef fck As Single) As Single
     'x_clos関数
-    Dim lo As Integer, Wh(220), zi As Short
-    Dim ccc As New VB6.FixedLengthString(250)
+    Dim lo As Integer, zi As Short
     Dim c As Short, llft(1) As Single
     Dim ab As Single
     lo = 11  '/* ウインドウ幅を計算する範囲の１／２ （２倍がウインドウ幅） */

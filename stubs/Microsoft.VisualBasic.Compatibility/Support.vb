@@ -60,12 +60,3 @@ Public Module Support
     End Function
 
 End Module
-
-''' <summary>A string of a fixed number of characters, spaces until it is set.</summary>
-Public Class FixedLengthString
-    Public Value As String
-
-    Public Sub New(ByVal MaxChars As Integer)
-        Value = Space(MaxChars)
-    End Sub
-End Class

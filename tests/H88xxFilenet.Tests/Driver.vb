@@ -74,7 +74,7 @@ Module Driver
 End Module
 
 ''' <summary>
-''' Runs the program in a process of its own for the jobs that end with End: "exit FOLDER" clicks
+''' Runs the program in a process of its own for the runs that end with End: "exit FOLDER" clicks
 ''' 終了; "convert FOLDER OUTPUT [TYPE [FEEDERS [BOX...]]]" sets the output name, and with TYPE the
 ''' measurement type, FEEDERS the feeder count and each BOX a Check1 box to check, then starts the
 ''' conversion, answers the wiring check ＯＫ and prints each feeder's harmonic power angle rht as

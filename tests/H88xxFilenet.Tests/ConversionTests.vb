@@ -11,10 +11,10 @@ Public Class ConversionTests
         End Using
     End Function
 
-    Private Shared Function Convert(ByVal Folder As String, ByVal Extra As String) As String
+    Private Shared Function Convert(ByVal Folder As String, ByVal Extra As String, Optional ByRef Printed As String = Nothing) As String
         Dim Output As String = IO.Path.Combine(Folder, "result")
         Dim Code As Integer = -1
-        Dim Printed As String = Run(Reflection.Assembly.GetExecutingAssembly().Location, "convert " & Folder & " " & Output & Extra, Code)
+        Printed = Run(Reflection.Assembly.GetExecutingAssembly().Location, "convert " & Folder & " " & Output & Extra, Code)
         Assert.Equal(0, Code)
         Assert.DoesNotContain("not ended", Printed)
         Return Output
@@ -81,11 +81,12 @@ Public Class ConversionTests
         ' Feeder 2, wired the other way round and set 反転, is feeder 1 with its fifth-order currents a
         ' quarter turn on.
         Dim Folder As String = Record("1 60 24-01-15 10:00:00 8835 " & TwoWattmeter & " 0.5,50,0.3,150,5,10,270 0.5,50,0.3,270,5,10,150")
-        Dim Printed As String = Run(Reflection.Assembly.GetExecutingAssembly().Location, "convert " & Folder & " " & IO.Path.Combine(Folder, "result") & " 2 2 2")
+        Dim Printed As String = Nothing
+        Dim Saved As String = Convert(Folder, " 2 2 2", Printed)
         Dim Angle As Short() = Printed.Split({"rht "}, StringSplitOptions.None)(1).Split(" "c).Select(Function(a) CShort(a)).ToArray()
         Assert.InRange(Math.Abs(Math.Abs(Angle(1) - Angle(0)) - 180), 88, 92)
         ' Feeder 2's currents follow the voltages and feeder 1's currents and angles in the record.
-        Dim Bytes As Byte() = IO.File.ReadAllBytes(IO.Path.Combine(Folder, "result.hn2"))
+        Dim Bytes As Byte() = IO.File.ReadAllBytes(Saved & ".hn2")
         Assert.InRange(BitConverter.ToSingle(Bytes, 6 + 1024 + 1536), 2.97!, 3.03!)
     End Sub
 
